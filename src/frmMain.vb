@@ -26,9 +26,9 @@ Public Class frmMain
             lblLC2.Text = "( " & xINV1.ToString & " )"
 
             Dim scTemp() As String = txtSC.Text.Split("k"c)
-            Dim scTotal As Integer = Val(txtSC.Text) * (1000 ^ (scTemp.Length - 1))
+            Dim scTotal As Long = Val(txtSC.Text) * (1000 ^ (scTemp.Length - 1))
             Dim lcTemp() As String = txtLC.Text.Split("k"c)
-            Dim lcTotal As Integer = Val(txtLC.Text) * (1000 ^ (lcTemp.Length - 1))
+            Dim lcTotal As Long = Val(txtLC.Text) * (1000 ^ (lcTemp.Length - 1))
 
             ' This goes negative when the ships on hand carry more than the cargo, so the counts
             ' still needed can show 0 or less.

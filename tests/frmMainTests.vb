@@ -36,6 +36,8 @@ Public Class frmMainTests
         Assert.Equal({"( 2 )", "( 1 )"}, {f.lblSC1.Text, f.lblLC1.Text})
         f.txtLC.Text = "1"
         Assert.Equal({"( -3 )", "( 0 )"}, {f.lblSC1.Text, f.lblLC1.Text})
+        f.txtLC.Text = "100k"
+        Assert.Equal({"( -499998 )", "( -99999 )"}, {f.lblSC1.Text, f.lblLC1.Text})
     End Sub
 
     <Fact>
@@ -63,7 +65,7 @@ Public Class frmMainTests
         f.txtMetal.Text = "12k"
         f.txtSC.Text = "1"
         Dim last As String() = Labels()
-        f.txtSC.Text = "3kkk"
+        f.txtSC.Text = "3kkkkkkk"
         Assert.Equal(last, Labels())
     End Sub
 End Class
