@@ -19,11 +19,11 @@ Public Class frmMain
 
             ' A small ship carries 5000 and a large one 25000, rounded up, so 12000 needs 3 small
             ' or 1 large.
-            Dim yINV1 As Long = Math.Ceiling(TotalResources / 5000)
-            Dim xINV1 As Long = Math.Ceiling(TotalResources / 25000)
+            Dim scNeeded As Long = Math.Ceiling(TotalResources / 5000)
+            Dim lcNeeded As Long = Math.Ceiling(TotalResources / 25000)
 
-            lblSC2.Text = "( " & yINV1.ToString & " )"
-            lblLC2.Text = "( " & xINV1.ToString & " )"
+            lblSC2.Text = "( " & scNeeded.ToString & " )"
+            lblLC2.Text = "( " & lcNeeded.ToString & " )"
 
             Dim scTemp() As String = txtSC.Text.Split("k"c)
             Dim scTotal As Long = Val(txtSC.Text) * (1000 ^ (scTemp.Length - 1))
@@ -33,11 +33,11 @@ Public Class frmMain
             ' This goes negative when the ships on hand carry more than the cargo, so the counts
             ' still needed can show 0 or less.
             Dim TotalLeft As Long = TotalResources - ((scTotal * 5000) + (lcTotal * 25000))
-            Dim yNeed As Long = Math.Ceiling(TotalLeft / 5000)
-            Dim xNeed As Long = Math.Ceiling(TotalLeft / 25000)
+            Dim scStillNeeded As Long = Math.Ceiling(TotalLeft / 5000)
+            Dim lcStillNeeded As Long = Math.Ceiling(TotalLeft / 25000)
 
-            lblSC1.Text = "( " & yNeed.ToString & " )"
-            lblLC1.Text = "( " & xNeed.ToString & " )"
+            lblSC1.Text = "( " & scStillNeeded.ToString & " )"
+            lblLC1.Text = "( " & lcStillNeeded.ToString & " )"
         Catch ex As Exception
 
         End Try
